@@ -12,6 +12,11 @@ Partial Public Class frmCLC
         speaker.SpeakAsync(strSay)
     End Sub
 
+    Private Sub btnVeryGood_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVeryGood.Click
+        InitializeSpeaker()
+        speaker.SpeakAsync("Very Good " & txtName.Text)
+    End Sub
+
     Private Sub btnClearSay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearSay.Click
         txtSay.Text = ""
         ' With strSay cleared, btnSay has no sentence to repeat until the next correct answer.
