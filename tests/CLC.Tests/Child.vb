@@ -15,10 +15,10 @@ Friend NotInheritable Class Child
     Private ReadOnly output As TextWriter = Console.Out
     Private WithEvents closer As New Timer With {.Interval = 50, .Enabled = True}
 
-    Public Sub New(Optional ByVal form As frmCLC = Nothing)
+    Public Sub New()
         Console.SetOut(speech)
-        Me.Form = If(form, New frmCLC)
-        Me.Form.Show()
+        Form = New frmCLC
+        Form.Show()
     End Sub
 
     Public Sub Press(ByVal button As Button)
