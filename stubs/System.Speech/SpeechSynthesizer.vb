@@ -11,7 +11,9 @@ Namespace System.Speech.Synthesis
         ' Each prompt waits for the one before it, so prompts are spoken in the order given.
         Private queue As Task = Task.FromResult(0)
 
+        ''' <summary>Throws for Nothing, as the synthesizer it stands for does.</summary>
         Public Sub SpeakAsync(ByVal textToSpeak As String)
+            If textToSpeak Is Nothing Then Throw New ArgumentNullException(NameOf(textToSpeak))
             Console.WriteLine("speak: " & textToSpeak)
             ' espeak-ng speaks 175 words a minute by default; each step of Rate scales that by
             ' the tenth root of 3, so -10 is a third of it and 10 three times it. Its amplitude
