@@ -103,8 +103,8 @@ Partial Public Class frmCLC
 
     'Spelling
     Private Sub chkSpelling_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkSpelling.CheckedChanged
-        ' SelectedItem is Nothing when no word is selected in lstWords, so a word must be selected
-        ' before Spelling is checked.
+        ' SelectedItem is Nothing when no word was loaded into lstWords, and CStr makes that an
+        ' empty word.
         If chkSpelling.Checked Then
 
             gbAlphabet.Visible = False
@@ -115,7 +115,7 @@ Partial Public Class frmCLC
             gbSpelling.Visible = True
 
             'Word
-            lblSpell.Text = lstWords.SelectedItem.ToString()
+            lblSpell.Text = CStr(lstWords.SelectedItem)
 
             ' These must be hidden directly. Unchecking chkAlphabet below runs while Fruit or Real
             ' Animals may still be checked, and then it skips hiding them.

@@ -169,9 +169,9 @@ Partial Public Class frmCLC
         strGood = strCorrect & txtName.Text
 
         ' Every letter button copies the box into strSay, and Clear empties both. So the praise
-        ' plays whenever the box has not been edited some other way since the last letter or
-        ' Clear.
-        If strSay = txtSpell.Text Then
+        ' plays when the box has not been edited some other way since the last letter or Clear,
+        ' and its letters spell the shown word in either case.
+        If strSay = txtSpell.Text AndAlso String.Compare(txtSpell.Text, lblSpell.Text, True) = 0 Then
             ' SpeakAsync queues prompts, so the praise follows the spoken letters rather than
             ' cutting them off.
             speaker.SpeakAsync(strGood)

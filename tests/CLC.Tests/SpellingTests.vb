@@ -34,7 +34,16 @@ Public Class SpellingTests
     End Sub
 
     <Fact>
-    Public Sub SayPraisesOnlyAWordBuiltWithTheLetterButtons()
+    Public Sub SpellingWithNoWordLoadedShowsNoWord()
+        Using child As New Child
+            child.Form.lstWords.Items.Clear()
+            child.Form.chkSpelling.Checked = True
+            Assert.Equal("", child.Form.lblSpell.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SayPraisesOnlyTheShownWordBuiltWithTheLetterButtons()
         Using child As New Child
             Dim form As frmCLC = child.Form
             form.txtName.Text = "Sam"
@@ -45,8 +54,13 @@ Public Class SpellingTests
             child.Press(form.btnSPSay)
             form.txtSpell.Text = "dog"
             child.Press(form.btnSPSay)
+            child.Press(form.btnSPClear)
+            child.Press(form.btnSPC)
+            child.Press(form.btnSPO)
+            child.Press(form.btnSPT)
+            child.Press(form.btnSPSay)
 
-            Assert.Equal({"speak: cat", "speak: that is correct Sam", "speak: cat"}, child.Spoken)
+            Assert.Equal({"speak: cat", "speak: that is correct Sam", "speak: cat", "speak: cot"}, child.Spoken)
         End Using
     End Sub
 End Class
