@@ -20,7 +20,7 @@ Partial Public Class frmCLC
     Private Sub btnClearSay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearSay.Click
         txtSay.Text = ""
         ' With strSay cleared, btnSay has no sentence to repeat until the next correct answer.
-        strSay = Nothing
+        strSay = String.Empty
         pbAnimal.Image = Nothing
         pbLetter.Image = Nothing
     End Sub

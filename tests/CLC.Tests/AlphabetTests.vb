@@ -47,6 +47,8 @@ Public Class AlphabetTests
             Assert.Equal("", form.txtSay.Text)
             Assert.Null(form.pbLetter.Image)
             Assert.Null(form.pbAnimal.Image)
+            child.Press(form.btnSay)
+            Assert.Equal({"speak: "}, child.Spoken)
 
             form.chkAlphabet.Checked = False
             Assert.False({form.gbAlphabet, form.pbLetter, form.pbAnimal, form.lblIsFor}.Any(Function(c) c.Visible))
