@@ -209,8 +209,8 @@ Partial Public Class frmCLC
         txtNum1.Text = ""
         txtNum2.Text = ""
         txtAnswer.Text = ""
-        ' Zeroing both answers drops the previous problem. Pressing Enter after Clear compares
-        ' against 0 until a second digit is entered again.
+        ' Zeroing both answers drops the previous problem. Enter asks to try again until a second
+        ' digit is entered again.
         ansPlus = 0
         ansMinus = 0
     End Sub
@@ -218,21 +218,21 @@ Partial Public Class frmCLC
     Private Sub btnPlus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlus.Click
         ' Two single digits give a sum from 0 to 18. This also runs through PerformClick from the
         ' digit handler, not only from a direct click.
-        ansPlus = CInt(txtNum1.Text) + CInt(txtNum2.Text)
+        ansPlus = Val(txtNum1.Text) + Val(txtNum2.Text)
     End Sub
 
     Private Sub btnMinus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinus.Click
-        ansMinus = CInt(txtNum1.Text) - CInt(txtNum2.Text)
+        ansMinus = Val(txtNum1.Text) - Val(txtNum2.Text)
     End Sub
 
     ''' <summary>
     ''' ansPlus and ansMinus are set only when the second digit is pressed, under the sign showing
     ''' then. Changing the sign afterward compares against whatever that operation last stored. An
-    ''' empty or non-numeric answer makes CInt throw.
+    ''' empty or non-numeric answer, or one given before the second digit, is met with Try Again.
     ''' </summary>
     Private Sub btnEnter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnter.Click
         If chkPlus.Checked = True Then
-            If CInt(txtAnswer.Text) = ansPlus Then
+            If txtNum2.Text <> "" AndAlso IsNumeric(txtAnswer.Text) AndAlso CInt(txtAnswer.Text) = ansPlus Then
                 ' CInt normalises what was typed, so an answer of "07" to 3 plus 4 is read as "3
                 ' plus 4 equals 7". The sentence stays in strSay so btnSay can repeat it.
                 strSay = CInt(txtNum1.Text) & " plus " & CInt(txtNum2.Text) & " equals " & CInt(txtAnswer.Text)
@@ -246,7 +246,7 @@ Partial Public Class frmCLC
             End If
 
         Else
-            If CInt(txtAnswer.Text) = ansMinus Then
+            If txtNum2.Text <> "" AndAlso IsNumeric(txtAnswer.Text) AndAlso CInt(txtAnswer.Text) = ansMinus Then
                 strSay = CInt(txtNum1.Text) & " minus " & CInt(txtNum2.Text) & " equals " & CInt(txtAnswer.Text)
                 InitializeSpeaker()
                 speaker.SpeakAsync(strSay)

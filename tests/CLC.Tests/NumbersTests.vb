@@ -19,6 +19,26 @@ Public Class NumbersTests
     End Sub
 
     <Fact>
+    Public Sub EnterWithNoProblemOrNoNumberAsksToTryAgain()
+        Using child As New Child
+            Dim form As frmCLC = child.Form
+            form.chkNumbers.Checked = True
+            child.Press(form.btnPlus)
+            child.Press(form.btnMinus)
+            child.Press(form.btnEnter)
+            form.txtAnswer.Text = "0"
+            child.Press(form.btnEnter)
+            child.Press(form.btn3)
+            child.Press(form.btn4)
+            form.txtAnswer.Text = "seven"
+            child.Press(form.btnEnter)
+
+            Assert.Equal({"Try Again :( ", "Try Again :( ", "Try Again :( "}, child.Messages)
+            Assert.Empty(child.Spoken)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ASubtractionNeedsTheLargerNumberFirst()
         Using child As New Child
             Dim form As frmCLC = child.Form
