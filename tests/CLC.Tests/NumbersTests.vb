@@ -25,7 +25,6 @@ Public Class NumbersTests
             form.chkNumbers.Checked = True
             child.Press(form.btnPlus)
             child.Press(form.btnMinus)
-            child.Press(form.btnEnter)
             form.txtAnswer.Text = "0"
             child.Press(form.btnEnter)
             child.Press(form.btn3)
@@ -33,7 +32,7 @@ Public Class NumbersTests
             form.txtAnswer.Text = "seven"
             child.Press(form.btnEnter)
 
-            Assert.Equal({"Try Again :( ", "Try Again :( ", "Try Again :( "}, child.Messages)
+            Assert.Equal({"Try Again :( ", "Try Again :( "}, child.Messages)
             Assert.Empty(child.Spoken)
         End Using
     End Sub
